@@ -536,7 +536,7 @@ Partial Public Class Form1
 #End Region
 #Region "2018 Mechanical"
     ''' <summary>
-    ''' Eight subjects, read from ComboBox242 down to ComboBox235.
+    ''' Eight subjects, read from ComboBox342 down to ComboBox335.
     ''' </summary>
     Private Sub Button116_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button116.Click
         'Mechanical
@@ -556,17 +556,17 @@ Partial Public Class Form1
         ' 4+4+3+3+5+4+2+2 = 27, the sum of the weights above.
         t = 27
         'mechanical
-        grade = ((ComboBox242.SelectedItem <> "") And (ComboBox241.SelectedItem <> "") And (ComboBox240.SelectedItem <> "") And (ComboBox239.SelectedItem <> "") And (ComboBox238.SelectedItem <> "") And (ComboBox237.SelectedItem <> "") And (ComboBox236.SelectedItem <> "") And (ComboBox235.SelectedItem <> ""))
+        grade = ((ComboBox342.SelectedItem <> "") And (ComboBox341.SelectedItem <> "") And (ComboBox340.SelectedItem <> "") And (ComboBox339.SelectedItem <> "") And (ComboBox338.SelectedItem <> "") And (ComboBox337.SelectedItem <> "") And (ComboBox336.SelectedItem <> "") And (ComboBox335.SelectedItem <> ""))
         If grade = True Then
             'mechanical
-            count(0) = gr(ComboBox242)
-            count(1) = gr(ComboBox241)
-            count(2) = gr(ComboBox240)
-            count(3) = gr(ComboBox239)
-            count(4) = gr(ComboBox238)
-            count(5) = gr(ComboBox237)
-            count(6) = gr(ComboBox236)
-            count(7) = gr(ComboBox235)
+            count(0) = gr(ComboBox342)
+            count(1) = gr(ComboBox341)
+            count(2) = gr(ComboBox340)
+            count(3) = gr(ComboBox339)
+            count(4) = gr(ComboBox338)
+            count(5) = gr(ComboBox337)
+            count(6) = gr(ComboBox336)
+            count(7) = gr(ComboBox335)
             'mechanical
             sum = 0
             ' 9 - 2 = 7, so the loop covers indices 0 to 7, one per box read above.

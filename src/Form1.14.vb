@@ -294,15 +294,15 @@ Partial Public Class Form1
 
     Private Sub Button115_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button115.Click
 
-        ComboBox242.Text = ""
-        ComboBox241.Text = ""
-        ComboBox240.Text = ""
-        ComboBox239.Text = ""
-        ComboBox238.Text = ""
-        ComboBox237.Text = ""
-        ComboBox236.Text = ""
-        ComboBox235.Text = ""
-        ComboBox234.Text = ""
+        ComboBox342.Text = ""
+        ComboBox341.Text = ""
+        ComboBox340.Text = ""
+        ComboBox339.Text = ""
+        ComboBox338.Text = ""
+        ComboBox337.Text = ""
+        ComboBox336.Text = ""
+        ComboBox335.Text = ""
+        ComboBox334.Text = ""
     End Sub
 
     Private Sub Button118_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button118.Click

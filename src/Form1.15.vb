@@ -14,7 +14,7 @@ Partial Public Class Form1
         Dim st1 As Integer
         Dim sum As Integer
         Dim credit_sum As Integer
-        credit_sum = 29
+        credit_sum = 27
         credit(0) = 4
         credit(1) = 4
         credit(2) = 3
@@ -315,7 +315,7 @@ Partial Public Class Form1
         Dim st1 As Integer
         Dim sum As Integer
         Dim credit_sum As Integer
-        credit_sum = 24
+        credit_sum = 12
         credit(0) = 3
         credit(1) = 3
         credit(2) = 3
