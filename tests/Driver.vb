@@ -59,6 +59,29 @@ Friend Module Driver
         target.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {GetType(EventArgs)}, Nothing).Invoke(target, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>Raises Tick on a timer, which runs the handlers joined to it.</summary>
+    Friend Sub Tick(ByVal target As Timer)
+        GetType(Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>
+    ''' Runs ExitHelper with way in a child process, and returns what it printed and its exit code.
+    ''' Where stoppedAt is given, the child's clock stands still at that time (faketime -f). Fails
+    ''' where the child has not ended within a minute.
+    ''' </summary>
+    Friend Function RunHelper(ByVal way As String, Optional ByVal stoppedAt As String = Nothing) As Tuple(Of String, Integer)
+        Dim start As New ProcessStartInfo("mono", """" & New Uri(GetType(Driver).Assembly.CodeBase).LocalPath & """ " & way)
+        If stoppedAt IsNot Nothing Then start = New ProcessStartInfo("faketime", "-f """ & stoppedAt & """ mono " & start.Arguments)
+        start.UseShellExecute = False
+        start.RedirectStandardOutput = True
+        Using child As Process = Process.Start(start)
+            Dim ended As Boolean = child.WaitForExit(60000)
+            If Not ended Then child.Kill()
+            Assert.True(ended)
+            Return Tuple.Create(child.StandardOutput.ReadToEnd().Trim(), child.ExitCode)
+        End Using
+    End Function
+
     ''' <summary>
     ''' Clicks target and returns the title and the text of the message box that it opens, which
     ''' it closes; Nothing in both where none opened.

@@ -9,15 +9,8 @@ Public Class ExitTests
     <InlineData("ExitToolStripMenuItem")>
     <InlineData("close")>
     Public Sub EachWayOutEndsTheProgram(ByVal way As String)
-        Dim start As New ProcessStartInfo("mono", """" & New Uri(GetType(ExitTests).Assembly.CodeBase).LocalPath & """ " & way)
-        start.UseShellExecute = False
-        start.RedirectStandardOutput = True
-        Using child As Process = Process.Start(start)
-            Dim ended As Boolean = child.WaitForExit(60000)
-            If Not ended Then child.Kill()
-            Assert.True(ended)
-            Assert.Equal("shown", child.StandardOutput.ReadToEnd().Trim())
-            Assert.Equal(0, child.ExitCode)
-        End Using
+        Dim run As Tuple(Of String, Integer) = RunHelper(way)
+        Assert.Equal("shown", run.Item1)
+        Assert.Equal(0, run.Item2)
     End Sub
 End Class

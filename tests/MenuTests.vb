@@ -69,7 +69,7 @@ Public Class MenuTests
     <Fact>
     Public Sub OneTimerTickWritesTheTimeAndTodaysDateOnEverySemestersClockBoard()
         OnUi(Sub()
-                 GetType(Timer).GetMethod("OnTick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(MainForm.Timer1, {EventArgs.Empty})
+                 Tick(MainForm.Timer1)
                  Dim boards As New List(Of GroupBox)
                  Dim visit As Action(Of Control) = Sub(parent)
                                                        For Each child As Control In parent.Controls
@@ -86,5 +86,13 @@ Public Class MenuTests
                      Assert.Contains(texts, Function(shown) System.Text.RegularExpressions.Regex.IsMatch(shown, "^\d\d:\d\d:\d\d$"))
                  Next
              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ATickOnAWholeSecondShowsThatSecond()
+        ' At a whole second TimeSpan.ToString writes no fraction: "14:05:09", not "14:05:09.1234567".
+        Dim run As Tuple(Of String, Integer) = RunHelper("Timer1", "2026-12-17 14:05:09")
+        Assert.Equal("shown" & vbLf & "14:05:09", run.Item1)
+        Assert.Equal(0, run.Item2)
     End Sub
 End Class
